@@ -8,7 +8,7 @@ Friend Class Vehicle
     Dim strNumber As String
     Dim intYear As Integer
     Dim dblMileage As Double
-    Dim [checked] As Object
+    Dim checked As Object
     Dim decStandardPrice As Decimal
 
     Sub New(ByVal strColor As String,
@@ -17,7 +17,7 @@ Friend Class Vehicle
                 ByVal strNumber As String,
                 ByVal intYear As Integer,
                 ByVal dblMileage As Double,
-                ByVal [checked] As Object,
+                ByVal checked As Object,
                 ByVal decStandardPrice As Decimal)
         ' Parameters share the field names, so without Me. each would assign to itself and leave
         ' the field at its default.

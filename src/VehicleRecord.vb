@@ -9,7 +9,7 @@ Friend Class VehicleRecord
     Dim strNumber As String
     Dim intYear As Integer
     Dim dblMileage As Double
-    Dim [checked] As Object
+    Dim checked As Object
     Dim decStandardPrice As Decimal
 
     Sub New(ByVal strColor As String,
@@ -18,7 +18,7 @@ Friend Class VehicleRecord
                 ByVal strNumber As String,
                 ByVal intYear As Integer,
                 ByVal dblMileage As Double,
-                ByVal [checked] As Object,
+                ByVal checked As Object,
                 ByVal decStandardPrice As Decimal)
         ' Me. picks the field over the same-named parameter; dropping it leaves every field at its
         ' default value.
